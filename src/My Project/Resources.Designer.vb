@@ -1,0 +1,17 @@
+Namespace My.Resources
+    ''' <summary>
+    ''' The project's resources (My Project/Resources.resx), looked up by name.
+    ''' </summary>
+    Friend Module Resources
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If resourceMan Is Nothing Then
+                    resourceMan = New Global.System.Resources.ResourceManager("FSUIPCExampleCode_VB.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+    End Module
+End Namespace
