@@ -34,7 +34,6 @@ Public Class FSUIPCConnection
     ''' <summary>Fills every offset of the group with the simulator's current values.</summary>
     Public Shared Sub Process(groupName As String)
         If Not connected Then Throw New InvalidOperationException("The connection to the simulator is not open.")
-        If Not File.Exists(SimulatorFile) Then Throw New InvalidOperationException("The simulator has gone: " & SimulatorFile & " does not exist.")
         Dim values As New Dictionary(Of Integer, Long)
         For Each line As String In File.ReadAllLines(SimulatorFile)
             Dim parts As String() = line.Split("="c)
