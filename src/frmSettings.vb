@@ -25,7 +25,7 @@ Public Class frmSettings
             Else
                 ' Accepts 20 through 300 inclusive, so 20 and 300 pass while 19 or 301 is
                 ' rejected.
-                If (Not (Integer.Parse(txtSimbriefTO.Text) >= 20 And Integer.Parse(txtSimbriefTO.Text) <= 300)) And requiredSimbrief = True Then
+                If requiredSimbrief = True AndAlso (Not (CInt(txtSimbriefTO.Text) >= 20 And CInt(txtSimbriefTO.Text) <= 300)) Then
                     MessageBox.Show("Simbrief value from 20 to 300 acceptable")
                 Else
                     If txtStartOffset.Text = "" And requiredSimbrief = True Then
@@ -35,7 +35,7 @@ Public Class frmSettings
                             MessageBox.Show("Block duration start offset must be number")
                         Else
                             ' Zero is allowed here; the end offset below may be any sign.
-                            If (Integer.Parse(txtStartOffset.Text) < 0) And requiredSimbrief = True Then
+                            If requiredSimbrief = True AndAlso (CInt(txtStartOffset.Text) < 0) Then
                                 MessageBox.Show("Block duration start offset value must be a zero or positive number")
                             Else
                                 If txtEndOffset.Text = "" And requiredSimbrief = True Then
@@ -45,10 +45,11 @@ Public Class frmSettings
                                         MessageBox.Show("Block duration end offset must be number")
                                     Else
                                         ' The main window fields are set before updateLastState so
-                                        ' that it saves the new values.
-                                        frmMain.minMinAdj = CInt(txtStartOffset.Text)
-                                        frmMain.minMaxAdj = CInt(txtEndOffset.Text)
-                                        frmMain.simbriefTO = CInt(txtSimbriefTO.Text)
+                                        ' that it saves the new values; a box that holds no number
+                                        ' (allowed only with an empty ID) keeps its saved value.
+                                        frmMain.minMinAdj = If(IsNumeric(txtStartOffset.Text), CInt(txtStartOffset.Text), frmMain.minMinAdj)
+                                        frmMain.minMaxAdj = If(IsNumeric(txtEndOffset.Text), CInt(txtEndOffset.Text), frmMain.minMaxAdj)
+                                        frmMain.simbriefTO = If(IsNumeric(txtSimbriefTO.Text), CInt(txtSimbriefTO.Text), frmMain.simbriefTO)
                                         frmMain.simbriefId = txtSimbriefID.Text
                                         frmMain.updateLastState()
                                         ' Reached only when every check passes; any message leaves

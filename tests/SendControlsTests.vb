@@ -16,14 +16,19 @@ Public Class SendControlsTests
         Return settings
     End Function
 
-    <Fact>
-    Public Sub SaveStoresTheSettingsThatANewPageReadsBack()
-        Dim settings As frmSettings = SettingsFor(New AC004_SendControls(), "123456", "60")
+    <Theory>
+    <InlineData("123456", "60", "5", "-10", "60", "5", "-10")>
+    <InlineData("123456", "20.5", "5.4", "-10", "20", "5", "-10")>
+    <InlineData("", "", "", "", "0", "0", "0")>
+    Public Sub SaveStoresTheSettingsThatANewPageReadsBack(simbriefId As String, timeout As String, startOffset As String, endOffset As String, savedTimeout As String, savedStart As String, savedEnd As String)
+        Dim settings As frmSettings = SettingsFor(New AC004_SendControls(), simbriefId, timeout)
+        settings.txtStartOffset.Text = startOffset
+        settings.txtEndOffset.Text = endOffset
         settings.btnSave.PerformClick()
         Assert.True(settings.IsDisposed)
 
         Dim restarted As New AC004_SendControls()
-        Assert.Equal({"123456", "60", "5", "-10"}, {restarted.simbriefId, CStr(restarted.simbriefTO), CStr(restarted.minMinAdj), CStr(restarted.minMaxAdj)})
+        Assert.Equal({simbriefId, savedTimeout, savedStart, savedEnd}, {restarted.simbriefId, CStr(restarted.simbriefTO), CStr(restarted.minMinAdj), CStr(restarted.minMaxAdj)})
     End Sub
 
     <Fact>

@@ -54,7 +54,7 @@ Public Partial Class LL003_UsingLatLonAreas
         Dim KMDW_Corner4 As New FsLatLonPoint(New FsLatitude(41, 47.58), New FsLongitude(-87, 44.53))
 
         'Define a airport bounding area: a Quadrilateral defined anticlockwise
-        KMDWBounds = New FsLatLonQuadrilateral(KMDW_Corner1, KMDW_Corner2, KMDW_Corner3, KMDW_Corner4)
+        KMDWBounds = New FsLatLonQuadrilateral(KMDW_Corner1, KMDW_Corner4, KMDW_Corner3, KMDW_Corner2)
     End Sub
 
     Protected Overrides Sub timerMain_Tick(sender As Object, e As EventArgs)
