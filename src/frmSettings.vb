@@ -1,13 +1,13 @@
 ''' <summary>
-''' Settings dialog; edits reach the main window only when Save succeeds.
+''' Settings dialog; edits reach the page that opened it only when Save succeeds.
 ''' </summary>
 Public Class frmSettings
-    Private frmMain As AdvancedConcepts.AC004_SendControls
+    Private parentPage As AdvancedConcepts.AC004_SendControls
     ''' <summary>
-    ''' Must be called before Save is clicked, since Save writes straight into this form.
+    ''' Must be called before Save is clicked, since Save writes straight into that page.
     ''' </summary>
     Public Sub setContext(ByRef frmParent As AdvancedConcepts.AC004_SendControls)
-        frmMain = frmParent
+        parentPage = frmParent
     End Sub
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' With an empty ID none of the checks below apply.
@@ -44,14 +44,14 @@ Public Class frmSettings
                                     If Not IsNumeric(txtEndOffset.Text) And requiredSimbrief = True Then
                                         MessageBox.Show("Block duration end offset must be number")
                                     Else
-                                        ' The main window fields are set before updateLastState so
+                                        ' The page's fields are set before updateLastState so
                                         ' that it saves the new values; a box that holds no number
                                         ' (allowed only with an empty ID) keeps its saved value.
-                                        frmMain.minMinAdj = If(IsNumeric(txtStartOffset.Text), CInt(txtStartOffset.Text), frmMain.minMinAdj)
-                                        frmMain.minMaxAdj = If(IsNumeric(txtEndOffset.Text), CInt(txtEndOffset.Text), frmMain.minMaxAdj)
-                                        frmMain.simbriefTO = If(IsNumeric(txtSimbriefTO.Text), CInt(txtSimbriefTO.Text), frmMain.simbriefTO)
-                                        frmMain.simbriefId = txtSimbriefID.Text
-                                        frmMain.updateLastState()
+                                        parentPage.minMinAdj = If(IsNumeric(txtStartOffset.Text), CInt(txtStartOffset.Text), parentPage.minMinAdj)
+                                        parentPage.minMaxAdj = If(IsNumeric(txtEndOffset.Text), CInt(txtEndOffset.Text), parentPage.minMaxAdj)
+                                        parentPage.simbriefTO = If(IsNumeric(txtSimbriefTO.Text), CInt(txtSimbriefTO.Text), parentPage.simbriefTO)
+                                        parentPage.simbriefId = txtSimbriefID.Text
+                                        parentPage.updateLastState()
                                         ' Reached only when every check passes; any message leaves
                                         ' the dialog open for correction.
                                         Me.Close()
